@@ -35,15 +35,18 @@ Public Class Form1
         btnPop3.SharedPropsInternal.DisplayStyle = ToolDisplayStyle.ImageAndText
 
         btn1.SharedProps.Caption = "&btn1"
+        PopupToolBar.Tools.Add(btn1)
         btn1.SharedPropsInternal.DisplayStyle = ToolDisplayStyle.ImageAndText
 
         btn2.SharedProps.Caption = "&btn2"
+        PopupToolBar.Tools.Add(btn2)
         btn2.SharedPropsInternal.DisplayStyle = ToolDisplayStyle.ImageAndText
 
         TextSample.SharedProps.Caption = "&Text Sample"
+        PopupToolBar.Tools.Add(TextSample)
         TextSample.SharedPropsInternal.DisplayStyle = ToolDisplayStyle.ImageAndText
 
-        btnChanges.Tools.AddToolRange(New String() {"Btn1", "Btn2", "btnPop3"})
+        btnChanges.Tools.AddToolRange(New String() {"Btn1", "Btn2", "Pop3"})
         btnPop3.Tools.AddToolRange(New String() {"TextSample"})
 
 
