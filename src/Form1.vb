@@ -16,10 +16,10 @@ Public Class Form1
         ' registered.
         PopupToolBar.Tools.Clear()
         PopupToolBar.Toolbars.Clear()
-        Dim t As New PopupMenuTool("PopTool")
-        t.SharedProps.Caption = "Menu"
-        t.AllowTearaway = True
-        PopupToolBar.Tools.Add(t)
+        Dim popTool As New PopupMenuTool("PopTool")
+        popTool.SharedProps.Caption = "Menu"
+        popTool.AllowTearaway = True
+        PopupToolBar.Tools.Add(popTool)
 
         btnChanges.SharedProps.Caption = "&Changes"
         PopupToolBar.Tools.Add(btnChanges)
@@ -28,7 +28,7 @@ Public Class Form1
 
         ' Looked up by key, so "PopChanges" must already be in PopupToolBar.Tools from the Add
         ' above.
-        t.Tools.Add(PopupToolBar.Tools("PopChanges"))
+        popTool.Tools.Add(PopupToolBar.Tools("PopChanges"))
 
         btnPop3.SharedProps.Caption = "&btnPop3"
         PopupToolBar.Tools.Add(btnPop3)
@@ -52,7 +52,7 @@ Public Class Form1
 
 
         ' Called last so the menu opens with every tool added above.
-        t.ShowPopup()
+        popTool.ShowPopup()
 
     End Sub
 
